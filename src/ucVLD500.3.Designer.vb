@@ -1,0 +1,4 @@
+Partial Class ucVLD500
+    Inherits System.Windows.Forms.UserControl
+
+End Class
