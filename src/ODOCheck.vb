@@ -1,5 +1,5 @@
-Imports QSSSystem.ConstantsAndStructures.QSSDataStructures
-Imports QSSSystem.QSSNetBase
+Imports TELTANORSystem.ConstantsAndStructures.TELTANORDataStructures
+Imports TELTANORSystem.TELTANORNetBase
 Public Class OdoCheck
   Private Shared _IsSearching As Boolean
   Private Shared _IsProcessing As Boolean
@@ -29,7 +29,7 @@ Public Class OdoCheck
     Do While _IsProcessing : Application.DoEvents() : Loop
   End Sub
 
-  Private Sub ProcessOdoRecCheck(ByVal sender As Object, ByRef MH As QSSSocketProxy.MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As QSSSocketProxy.ServerRequestStatus)
+  Private Sub ProcessOdoRecCheck(ByVal sender As Object, ByRef MH As TELTANORSocketProxy.MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As TELTANORSocketProxy.ServerRequestStatus)
     RemoveHandlers()
     _IsProcessing = True
     _IsSearching = False
@@ -38,14 +38,14 @@ Public Class OdoCheck
         _HasOdo = True
       Case "04" 'no records
         _HasOdo = False
-        MsgBox(strInfo, vbExclamation, QSSGlobal.ApplicationFriendlyName & " - Add Not Allowed")
+        MsgBox(strInfo, vbExclamation, TELTANORGlobal.ApplicationFriendlyName & " - Add Not Allowed")
       Case "05", "06" 'server errors
         _HasOdo = False
-        MsgBox("Problem encountered with odometer check." & Chr(13) + Chr(10) & "The server returned the following message: " & strInfo, vbExclamation, QSSGlobal.ApplicationFriendlyName & " - Operation Failed")
+        MsgBox("Problem encountered with odometer check." & Chr(13) + Chr(10) & "The server returned the following message: " & strInfo, vbExclamation, TELTANORGlobal.ApplicationFriendlyName & " - Operation Failed")
     End Select
     _mainForm.DisplayStatus("")
 
-    Call QSSGlobal.CloseProgress()
+    Call TELTANORGlobal.CloseProgress()
     _IsProcessing = False
     RaiseEvent OdoRecCheckDone()
   End Sub

@@ -1,4 +1,4 @@
-Imports QSSSystem.QSSNetBase
+Imports TELTANORSystem.TELTANORNetBase
 <System.Serializable()> _
 Friend NotInheritable Class ApplicationSettingsManager
 
@@ -326,7 +326,7 @@ Friend NotInheritable Class ApplicationSettingsManager
   Private Shared _BFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
   'this is the folder where serialized data will reside
-  Private Shared _SerializationFolder As String = QSSGlobal.QSSPathDataQCCUser & "\Data\"
+  Private Shared _SerializationFolder As String = TELTANORGlobal.QSSPathDataQCCUser & "\Data\"
 
   Private Shared ReadOnly _SaveName As String = "ApplicationSettingsManager"
   Private Shared ReadOnly _SaveNameG As String = "ApplicationSettingsManagerG"
@@ -398,7 +398,7 @@ Public NotInheritable Class SystemSecurityManager
       QSSXDSProxy.SecurityRequestForModule("QPAYROLL", "HRVLD")
       QSSXDSProxy.SecurityRetrieveForModule("QPAYROLL", "HRVLD", False, True)
       __GlobalSecurityFlag = QSSXDSProxy.SecurityRetrieveAccessFlag("QPAYROLL", "HRVLD", "W", True)
-      If Not QSSGlobal.GlobalWriteAccess Then
+      If Not TELTANORGlobal.GlobalWriteAccess Then
         __GlobalSecurityFlag = "R"
       End If
       If __GlobalSecurityFlag <> "R" Then
@@ -418,7 +418,7 @@ Public NotInheritable Class SystemSecurityManager
   Public Shared Function IsApplicationWritable() As Boolean
     Dim writable As Boolean = False
     If IsInitialized Then
-      writable = QSSGlobal.GlobalWriteAccess AndAlso __GlobalSecurityFlag = "W"
+      writable = TELTANORGlobal.GlobalWriteAccess AndAlso __GlobalSecurityFlag = "W"
     End If
     Return writable
   End Function

@@ -1,4 +1,4 @@
-Imports QSSSystem.GUI.Controls
+Imports TELTANORSystem.GUI.Controls
 
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -12,60 +12,60 @@ Partial Public Class ucVLD011
     ''' Each label is followed by a cycle, month and year text box for one pay period code. The
     ''' codes are 0 to 9 and B, each with its own three boxes.
     ''' </summary>
-    Friend WithEvents QssLabel35 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel34 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel33 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel32 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel31 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel30 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel29 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel28 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel27 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel25 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents qtxtCycle8 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents QssLabel24 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents qtxtYear9 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtMo9 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtCycle9 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents QssLabel35 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel34 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel33 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel32 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel31 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel30 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel29 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel28 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel27 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel25 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtCycle8 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssLabel24 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtYear9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtMo9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtCycle9 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     ''' <summary>
     ''' Code P has only a cycle box, with no month or year.
     ''' </summary>
-    Friend WithEvents qtxtCycleP As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents QssLabel17 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel18 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel19 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel20 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel21 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel22 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel16 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel15 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel14 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel13 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel12 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel11 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel8 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel9 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel10 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel7 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel6 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents qlbl1 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel5 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel4 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents qtxtProcYear As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtProcMonth As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents QssLabel2 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents qcmbLoadEmployerVD As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents QssLabel26 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents qcmbLoadEmployeeVD As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents qtxtBenHistFile As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents QssLabel1 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents qtxtCycleP As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssLabel17 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel18 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel19 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel20 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel21 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel22 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel16 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel15 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel14 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel13 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel12 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel11 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel8 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel9 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel10 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel7 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel6 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qlbl1 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel5 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel4 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtProcYear As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtProcMonth As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssLabel2 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbLoadEmployerVD As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents QssLabel26 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qcmbLoadEmployeeVD As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qtxtBenHistFile As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssLabel1 As TELTANORSystem.GUI.Controls.TELTANORLabel
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents QssLabel36 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents QssLabel37 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents qtxtDedProcTo As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDedProcFrom As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtBxRpTitle As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents QssLabel23 As QSSSystem.GUI.Controls.QSSLabel
+    Friend WithEvents QssLabel36 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents QssLabel37 As TELTANORSystem.GUI.Controls.TELTANORLabel
+    Friend WithEvents qtxtDedProcTo As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDedProcFrom As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtBxRpTitle As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents QssLabel23 As TELTANORSystem.GUI.Controls.TELTANORLabel
 
 #Region "Variables"
     ''' <summary>
