@@ -347,6 +347,8 @@ Public NotInheritable Class SystemSecurityManager
   Private Shared __Node2TaskMap As New Dictionary(Of String, String)
   Private Shared __Node2EnabledMap As New Dictionary(Of String, Boolean)
   Private Shared __Node2WritableMap As New Dictionary(Of String, Boolean)
+  Private Shared __GlobalSecurityFlag As String = "R"
+  Private Shared __GlobalSecFlagResolved As Boolean = False
   Private Shared _isInitialized As Boolean = False
 
   Private Sub New()
