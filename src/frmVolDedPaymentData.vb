@@ -883,10 +883,11 @@ Partial Friend Class frmVolDedPaymentData
             End If
             _VolDedPayment.QDBIAddVDP = vdpt
             _VolDedPayment.QDBIAddVPDetails = detailcol
-            AddHandler _VolDedPayment.NotifyRecordAdded, AddressOf FinishedUpdating
             If _MyMode = ConstantsAndStructures.TELTANOREnumerations.DATA_FORM_MODE.Add Then
+                AddHandler _VolDedPayment.NotifyRecordAdded, AddressOf FinishedUpdating
                 _VolDedPayment.QDBIAdd(_MySocketProxy)
             Else
+                AddHandler _VolDedPayment.NotifyRecordUpdated, AddressOf FinishedUpdating
                 _VolDedPayment.QDBIChange(_MySocketProxy)
             End If
         End If
