@@ -118,3 +118,23 @@ Public Module Dialogs
     End Sub
 
 End Module
+
+Public Module Events
+
+    ''' <summary>Raises an event of a control as Windows Forms does, through its protected On… method.</summary>
+    Public Sub Fire(ByVal target As Object, ByVal onMethod As String, ByVal e As EventArgs)
+        target.GetType.GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType}, Nothing).Invoke(target, New Object() {e})
+    End Sub
+
+    ''' <summary>Presses Enter on a node of the main window's tree.</summary>
+    Public Sub OpenNode(ByVal text As String)
+        Dim tree As TreeView = AlbeNo.EntryPoint._mainForm.treeMain
+        tree.SelectedNode = AllNodes(tree.Nodes).First(Function(n) n.Text = text)
+        Fire(tree, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
+    End Sub
+
+    Public Function AllNodes(ByVal nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nodes.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
+    End Function
+
+End Module

@@ -7,7 +7,7 @@ Namespace TELTANORSystem.GUI.GlobalDialogs
 
         ''' <summary>Shows the application's name and version and the signed-in user.</summary>
         Public Shared Sub LaunchAbout()
-            Dim app As Reflection.AssemblyName = Reflection.Assembly.GetEntryAssembly().GetName()
+            Dim app As Reflection.AssemblyName = TELTANORClass.MainForm.GetType.Assembly.GetName()
             MessageBox.Show(TELTANORGlobal.ApplicationFriendlyName & vbCrLf & "Version " & app.Version.ToString & vbCrLf & vbCrLf &
                             "User: " & TELTANORClass.UserName & "   District: " & TELTANORClass.UserDiNo & "   Year: " & TELTANORClass.UserYear,
                             "About " & TELTANORGlobal.ApplicationFriendlyName)

@@ -267,8 +267,8 @@ Namespace TELTANORSystem.TELTANORNetBase
         Public Shared Sub PrintForm(ByVal form As Form, ByVal landscape As Boolean, ByVal fitToPage As Boolean)
             Dim folder As String = StandInData.PathOf("prints")
             Directory.CreateDirectory(folder)
-            Using bmp As New Bitmap(form.Width, form.Height)
-                form.DrawToBitmap(bmp, New Rectangle(0, 0, form.Width, form.Height))
+            Using bmp As New Bitmap(form.Width, form.Height), g As Graphics = Graphics.FromImage(bmp)
+                g.CopyFromScreen(form.Location, Point.Empty, form.Size)
                 bmp.Save(Path.Combine(folder, form.Name & "_" & Now.ToString("yyyyMMdd_HHmmss_fff") & ".png"), Imaging.ImageFormat.Png)
             End Using
         End Sub

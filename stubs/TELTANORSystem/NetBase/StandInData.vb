@@ -47,7 +47,7 @@ Namespace TELTANORSystem.TELTANORNetBase
                 sb.Append(String.Join("|", columns.Select(Function(c) If(row.ContainsKey(c), row(c), ""))) & vbLf)
             Next
             Directory.CreateDirectory(Folder)
-            IO.File.WriteAllText(PathOf(name & ".txt"), sb.ToString, Encoding.UTF8)
+            IO.File.WriteAllText(PathOf(name & ".txt"), sb.ToString, New UTF8Encoding(False))
         End Sub
 
         Public Function ReadPairs(ByVal name As String) As Dictionary(Of String, String)
@@ -63,7 +63,7 @@ Namespace TELTANORSystem.TELTANORNetBase
 
         Public Sub WritePairs(ByVal name As String, ByVal pairs As Dictionary(Of String, String))
             Directory.CreateDirectory(Folder)
-            IO.File.WriteAllLines(PathOf(name & ".txt"), pairs.Select(Function(p) p.Key & "=" & p.Value).ToArray, Encoding.UTF8)
+            IO.File.WriteAllLines(PathOf(name & ".txt"), pairs.Select(Function(p) p.Key & "=" & p.Value).ToArray, New UTF8Encoding(False))
         End Sub
 
         ''' <summary>One value of the signed-in user's record (user.txt), "" when absent.</summary>
