@@ -67,7 +67,7 @@ Namespace TELTANORSystem.TELTANORNetBase
             Return StandInData.UserValue(key)
         End Function
 
-        ''' <summary>The framework's art is not here: every key gives the same blank 16x16 icon.</summary>
+        ''' <summary>The framework's art is not here: every key gives the same blank placeholder, a framed grey square.</summary>
         Public Function GetTELTANORIcon(ByVal name As String) As Icon
             If _BlankIcon Is Nothing Then
                 Dim ico As New MemoryStream
@@ -75,7 +75,15 @@ Namespace TELTANORSystem.TELTANORNetBase
                 w.Write(New Short() {0, 1, 1}.SelectMany(AddressOf BitConverter.GetBytes).ToArray)
                 w.Write(New Byte() {16, 16, 0, 0}) : w.Write(CShort(1)) : w.Write(CShort(32)) : w.Write(40 + 1024 + 64) : w.Write(22)
                 w.Write(40) : w.Write(16) : w.Write(32) : w.Write(CShort(1)) : w.Write(CShort(32)) : w.Write(New Byte(23) {})
-                w.Write(New Byte(1024 + 64 - 1) {})
+                For y As Integer = 0 To 15
+                    For x As Integer = 0 To 15
+                        Dim edge As Boolean = x = 1 OrElse x = 14 OrElse y = 1 OrElse y = 14
+                        Dim inside As Boolean = x > 0 AndAlso x < 15 AndAlso y > 0 AndAlso y < 15
+                        Dim grey As Byte = CByte(If(edge, 110, 215))
+                        w.Write(New Byte() {grey, grey, grey, CByte(If(inside, 255, 0))})
+                    Next
+                Next
+                w.Write(New Byte(63) {})
                 ico.Position = 0
                 _BlankIcon = New Icon(ico)
             End If
@@ -300,6 +308,7 @@ Namespace TELTANORSystem.TELTANORNetBase
             If showDistrict Then strip.Items.Add(New ToolStripStatusLabel("Dist: " & TELTANORClass.UserDiNo))
             If showYear Then strip.Items.Add(New ToolStripStatusLabel("Yr: " & TELTANORClass.UserYear))
             If showDate Then strip.Items.Add(New ToolStripStatusLabel(Today.ToString("MM/dd/yyyy")))
+            _Owner.Controls.RemoveByKey(strip.Name)
             _Owner.Controls.Add(strip)
         End Sub
 
