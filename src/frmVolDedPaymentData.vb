@@ -31,7 +31,7 @@ Partial Friend Class frmVolDedPaymentData
     ''' LoadDataFields waits on _AcctFormatDone before filling the account.
     ''' </summary>
     Private _MyMode As TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.DATA_FORM_MODE
-    Private _CurrentVolDedPayment As Databases.GLDSYS.VOL_DED_PAYMENT
+    Private _CurrentVolDedPayment As New Databases.GLDSYS.VOL_DED_PAYMENT(Nothing)
     Private _XferRecord As New Databases.GLDSYS.VOL_DED_PAYMENT(Nothing)
     Private _CompletedLoad As Boolean = False
     Private _SaveClose As Boolean = False
@@ -627,7 +627,7 @@ Partial Friend Class frmVolDedPaymentData
                 If qgrdDetail.CurrentCell IsNot Nothing AndAlso qgrdDetail.CurrentCell.EditedFormattedValue IsNot Nothing Then
 
                     If qgrdDetail.CurrentCell.Value IsNot DBNull.Value Then
-                        If qgrdDetail.CurrentCell.Value.ToString <> qgrdDetail.CurrentCell.EditedFormattedValue.ToString Then
+                        If CStr(qgrdDetail.CurrentCell.Value) <> qgrdDetail.CurrentCell.EditedFormattedValue.ToString Then
                             InCall = True
                             qgrdDetail.CurrentCell.Value = qgrdDetail.CurrentCell.EditedFormattedValue.ToString
                             InCall = False
