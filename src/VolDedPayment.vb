@@ -90,7 +90,7 @@ Public Class VolDedPayment
     Public Sub Delete(ByVal socket As TELTANORSocketProxy, ByVal id As String)
         Send(socket, "04", "00", Num(TELTANORClass.UserDiNo, 3) & Num(id, 6),
              Sub(status, info)
-                 Report(status, info, "deleted", "Delete")
+                 Report(status, info, "deleted", "Delete Not Allowed")
                  RaiseEvent NotifyRecordDeleted()
              End Sub)
     End Sub
@@ -127,7 +127,7 @@ Public Class VolDedPayment
         ElseIf status = "04" Then
             _mainForm.DisplayStatus(info)
         Else
-            Problem(info, "search")
+            Problem(info)
         End If
         _AllRecords = result
         RaiseEvent NotifyGetAllRecordsDone()
@@ -148,7 +148,7 @@ Public Class VolDedPayment
                 End If
             Next
         Else
-            Report(status, info, "", "Inspect")
+            Report(status, info, "", "Not Found")
         End If
         _Requested = payment
         _DetailRecords = details
@@ -156,28 +156,31 @@ Public Class VolDedPayment
     End Sub
 
     Private Sub Added(ByVal status As String, ByVal info As String)
-        Report(status, info, "added", "Add")
+        Report(status, info, "added", "Add Not Allowed")
         RaiseEvent NotifyRecordAdded()
     End Sub
 
     Private Sub Updated(ByVal status As String, ByVal info As String)
-        Report(status, info, "changed", "Change")
+        Report(status, info, "changed", "Change Not Allowed")
         RaiseEvent NotifyRecordUpdated()
     End Sub
 
-    ''' <summary>Success goes to the main window's status text; a refusal or an error to a message box.</summary>
-    Private Sub Report(ByVal status As String, ByVal info As String, ByVal done As String, ByVal action As String)
+    ''' <summary>
+    ''' Success ("03") goes to the main window's status text as "Vol Ded Payment 000106 added" (when
+    ''' done is given); a refusal ("04") to a message box titled refused; anything else is an error.
+    ''' </summary>
+    Private Sub Report(ByVal status As String, ByVal info As String, ByVal done As String, ByVal refused As String)
         If status = "03" Then
             If done <> "" Then _mainForm.DisplayStatus("Vol Ded Payment " & info & " " & done)
         ElseIf status = "04" Then
-            MsgBox(info, vbExclamation, TELTANORGlobal.ApplicationFriendlyName & " - " & action & " Not Allowed")
+            MsgBox(info, vbExclamation, TELTANORGlobal.ApplicationFriendlyName & " - " & refused)
         Else
-            Problem(info, action.ToLower)
+            Problem(info)
         End If
     End Sub
 
-    Private Sub Problem(ByVal info As String, ByVal action As String)
-        MsgBox("Problem encountered with the Vol Ded Payment " & action & "." & Chr(13) & Chr(10) & "The server returned the following message: " & info, vbExclamation, TELTANORGlobal.ApplicationFriendlyName & " - Operation Failed")
+    Private Sub Problem(ByVal info As String)
+        MsgBox("Problem encountered with the Vol Ded Payment request." & Chr(13) & Chr(10) & "The server returned the following message: " & info, vbExclamation, TELTANORGlobal.ApplicationFriendlyName & " - Operation Failed")
     End Sub
 
 #End Region
