@@ -703,7 +703,7 @@ Public Class frmReport
 
             For c As Integer = 0 To 9
                 Try
-                    Dim yr As String = CType(.Controls("qtxtYr" & c.ToString), 
+                    Dim yr As String = CType(.Controls("qtxtYear" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("Year" & c.ToString, yr, False)
                 Catch ex As Exception
@@ -754,7 +754,7 @@ Public Class frmReport
 
             For c As Integer = 0 To 9
                 Try
-                    Dim yr As String = CType(.Controls("qtxtYr" & c.ToString), 
+                    Dim yr As String = CType(.Controls("qtxtYear" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("Year" & c.ToString, yr, False)
                 Catch ex As Exception
@@ -801,7 +801,7 @@ Public Class frmReport
 
             For c As Integer = 0 To 9
                 Try
-                    Dim yr As String = CType(.Controls("qtxtYr" & c.ToString), 
+                    Dim yr As String = CType(.Controls("qtxtYear" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("Year" & c.ToString, yr, False)
                 Catch ex As Exception
@@ -838,7 +838,7 @@ Public Class frmReport
             Call Preset.AddBulkTagValue("ReptTitl", .qtxtReptTitle.Text, False)
             For c As Integer = 1 To 20
                 Try
-                    Dim mon As String = CType(.Controls("qtxtMo" & c.ToString), 
+                    Dim mon As String = CType(.GroupBox1.Controls("qtxtMo" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("Month" & c.ToString, mon, False)
                 Catch ex As Exception
@@ -848,7 +848,7 @@ Public Class frmReport
 
             For c As Integer = 1 To 20
                 Try
-                    Dim yr As String = CType(.Controls("qtxtYr" & c.ToString), 
+                    Dim yr As String = CType(.GroupBox1.Controls("qtxtYr" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("Year" & c.ToString, yr, False)
                 Catch ex As Exception
@@ -858,7 +858,7 @@ Public Class frmReport
 
             For c As Integer = 1 To 20
                 Try
-                    Dim fr As String = CType(.Controls("qtxtFrom" & c.ToString), 
+                    Dim fr As String = CType(.GroupBox1.Controls("qtxtFrom" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("From" & c.ToString, fr, False)
                 Catch ex As Exception
@@ -868,7 +868,7 @@ Public Class frmReport
 
             For c As Integer = 1 To 20
                 Try
-                    Dim t As String = CType(.Controls("qtxtTo" & c.ToString), 
+                    Dim t As String = CType(.GroupBox1.Controls("qtxtTo" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("To" & c.ToString, t, False)
                 Catch ex As Exception
@@ -889,7 +889,7 @@ Public Class frmReport
             Call Preset.AddBulkTagValue("ReptTitl", .qtxtReptTitle.Text, False)
             For c As Integer = 1 To 20
                 Try
-                    Dim mon As String = CType(.Controls("qtxtMo" & c.ToString), 
+                    Dim mon As String = CType(.GroupBox1.Controls("qtxtMo" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("Month" & c.ToString, mon, False)
                 Catch ex As Exception
@@ -899,7 +899,7 @@ Public Class frmReport
 
             For c As Integer = 1 To 20
                 Try
-                    Dim yr As String = CType(.Controls("qtxtYr" & c.ToString), 
+                    Dim yr As String = CType(.GroupBox1.Controls("qtxtYr" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("Year" & c.ToString, yr, False)
                 Catch ex As Exception
@@ -909,7 +909,7 @@ Public Class frmReport
 
             For c As Integer = 1 To 20
                 Try
-                    Dim fr As String = CType(.Controls("qtxtFrom" & c.ToString), 
+                    Dim fr As String = CType(.GroupBox1.Controls("qtxtFrom" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("From" & c.ToString, fr, False)
                 Catch ex As Exception
@@ -919,7 +919,7 @@ Public Class frmReport
 
             For c As Integer = 1 To 20
                 Try
-                    Dim t As String = CType(.Controls("qtxtTo" & c.ToString), 
+                    Dim t As String = CType(.GroupBox1.Controls("qtxtTo" & c.ToString), 
                                 TELTANORTextBox).Text
                     Call Preset.AddBulkTagValue("To" & c.ToString, t, False)
                 Catch ex As Exception
@@ -1006,7 +1006,7 @@ Public Class frmReport
 
                 For c = 0 To 9
                     Try
-                        .Controls("qtxtYr" & c.ToString).Text = 
+                        .Controls("qtxtYear" & c.ToString).Text = 
                                     CType(Preset.BulkTagsValue("Year" & c.ToString),String)
                     Catch ex As Exception
                     End Try
@@ -1060,7 +1060,7 @@ Public Class frmReport
 
                 For c = 0 To 9
                     Try
-                        .Controls("qtxtYr" & c.ToString).Text = 
+                        .Controls("qtxtYear" & c.ToString).Text = 
                                     CType(Preset.BulkTagsValue("Year" & c.ToString),String)
                     Catch ex As Exception
                     End Try
@@ -1112,7 +1112,7 @@ Public Class frmReport
 
                 For c = 0 To 9
                     Try
-                        .Controls("qtxtYr" & c.ToString).Text = 
+                        .Controls("qtxtYear" & c.ToString).Text = 
                                     CType(Preset.BulkTagsValue("Year" & c.ToString),String)
                     Catch ex As Exception
                     End Try
@@ -1146,7 +1146,7 @@ Public Class frmReport
 
                 For c = 1 To 20
                     Try
-                        .Controls("qtxtMo" & c.ToString).Text = CType(Preset.BulkTagsValue("Month" & c.ToString, ""),String)
+                        .GroupBox1.Controls("qtxtMo" & c.ToString).Text = CType(Preset.BulkTagsValue("Month" & c.ToString, ""),String)
                     Catch ex As Exception
                     End Try
 
@@ -1154,7 +1154,7 @@ Public Class frmReport
 
                 For c = 1 To 20
                     Try
-                        .Controls("qtxtYr" & c.ToString).Text = CType(Preset.BulkTagsValue("Year" & c.ToString),String)
+                        .GroupBox1.Controls("qtxtYr" & c.ToString).Text = CType(Preset.BulkTagsValue("Year" & c.ToString),String)
                     Catch ex As Exception
                     End Try
 
@@ -1162,7 +1162,7 @@ Public Class frmReport
 
                 For c = 1 To 20
                     Try
-                        .Controls("qtxtFrom" & c.ToString).Text = 
+                        .GroupBox1.Controls("qtxtFrom" & c.ToString).Text = 
                                     CType(Preset.BulkTagsValue("From" & c.ToString),String)
                     Catch ex As Exception
                     End Try
@@ -1171,7 +1171,7 @@ Public Class frmReport
 
                 For c = 1 To 20
                     Try
-                        .Controls("qtxtTo" & c.ToString).Text = 
+                        .GroupBox1.Controls("qtxtTo" & c.ToString).Text = 
                                     CType(Preset.BulkTagsValue("To" & c.ToString),String)
                     Catch ex As Exception
                     End Try
@@ -1195,7 +1195,7 @@ Public Class frmReport
 
                 For c = 1 To 20
                     Try
-                        .Controls("qtxtMo" & c.ToString).Text = CType(Preset.BulkTagsValue("Month" & c.ToString, ""),String)
+                        .GroupBox1.Controls("qtxtMo" & c.ToString).Text = CType(Preset.BulkTagsValue("Month" & c.ToString, ""),String)
                     Catch ex As Exception
                     End Try
 
@@ -1203,7 +1203,7 @@ Public Class frmReport
 
                 For c = 1 To 20
                     Try
-                        .Controls("qtxtYr" & c.ToString).Text = CType(Preset.BulkTagsValue("Year" & c.ToString),String)
+                        .GroupBox1.Controls("qtxtYr" & c.ToString).Text = CType(Preset.BulkTagsValue("Year" & c.ToString),String)
                     Catch ex As Exception
                     End Try
 
@@ -1211,7 +1211,7 @@ Public Class frmReport
 
                 For c = 1 To 20
                     Try
-                        .Controls("qtxtFrom" & c.ToString).Text = 
+                        .GroupBox1.Controls("qtxtFrom" & c.ToString).Text = 
                                     CType(Preset.BulkTagsValue("From" & c.ToString),String)
                     Catch ex As Exception
                     End Try
@@ -1220,7 +1220,7 @@ Public Class frmReport
 
                 For c = 1 To 20
                     Try
-                        .Controls("qtxtTo" & c.ToString).Text = 
+                        .GroupBox1.Controls("qtxtTo" & c.ToString).Text = 
                                     CType(Preset.BulkTagsValue("To" & c.ToString),String)
                     Catch ex As Exception
                     End Try
