@@ -32,11 +32,10 @@ Public Module TestSupport
                           Catch ex As Exception
                               failure = ex
                           Finally
-                              Dialogs.Stop()
                               done.Set()
                           End Try
                       End Sub)
-            done.Wait()
+            If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The UI thread did not finish the test")
         End Using
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
@@ -53,6 +52,7 @@ Public Module TestSupport
                                   _Busy = False
                               End Sub
         take.Start()
+        Dialogs.Start()
         AlbeNo.EntryPoint.main(New String() {})
     End Sub
 
@@ -86,8 +86,8 @@ Public Module TestSupport
 End Module
 
 ''' <summary>
-''' While started, closes each message box the program shows, recording its text, with the next
-''' queued answer (Yes, or OK, when none is queued).
+''' Closes each message box the program shows, recording its text, with the next queued answer (Yes,
+''' or OK, when none is queued). Start clears what was recorded and queues a test's answers.
 ''' </summary>
 Public Module Dialogs
 
@@ -103,10 +103,6 @@ Public Module Dialogs
         Next
         If _Watch Is Nothing Then _Watch = New Windows.Forms.Timer With {.Interval = 30}
         _Watch.Start()
-    End Sub
-
-    Public Sub [Stop]()
-        If _Watch IsNot Nothing Then _Watch.Stop()
     End Sub
 
     Private Sub Watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _Watch.Tick
