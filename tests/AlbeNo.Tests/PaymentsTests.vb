@@ -173,6 +173,7 @@ Public Class PaymentsTests
                 Dim p As Dictionary(Of String, String) = Payment("000106")
                 Assert.Equal({"007", "0105", "24.50", "1020003200", "00000000", "PAYCLERK"}, {p("DiGl"), p("VdNo"), p("Amount"), p("AcctClass"), p("DatePaid"), p("AuditID")})
                 Assert.Equal({"30.00", "-5.50"}, Lines("000106").Select(Function(l) l("Amount")))
+                Assert.Equal({"111223333", "000000000"}, Lines("000106").Select(Function(l) l("SSN")))
                 Search()
                 Assert.Contains("000106", Numbers())
             End Sub)

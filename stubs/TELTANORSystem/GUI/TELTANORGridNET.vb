@@ -80,6 +80,21 @@ Namespace TELTANORSystem.GUI.Controls
             End Set
         End Property
 
+        ' Mono binds a grid again when its handle is made, dropping the column setup done before: the
+        ' handle is made when the data arrives.
+        Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
+            If Not IsHandleCreated Then CreateHandle()
+            MyBase.OnDataSourceChanged(e)
+        End Sub
+
+        ' Mono raises CellValidated before it stores the edited value: it is stored first, as Windows Forms does.
+        Protected Overrides Sub OnCellValidated(ByVal e As DataGridViewCellEventArgs)
+            If IsCurrentCellInEditMode AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = e.ColumnIndex Then
+                Item(e.ColumnIndex, e.RowIndex).Value = EditingControl.Text
+            End If
+            MyBase.OnCellValidated(e)
+        End Sub
+
         ' Column index of the current cell, -1 when there is none.
         Public Function GetCurrentColumn() As Integer
             If CurrentCell Is Nothing Then Return -1
