@@ -31,7 +31,7 @@ Partial Friend Class frmVolDedPaymentData
     ''' LoadDataFields waits on _AcctFormatDone before filling the account.
     ''' </summary>
     Private _MyMode As TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.DATA_FORM_MODE
-    Private _CurrentVolDedPayment As New Databases.GLDSYS.VOL_DED_PAYMENT(Nothing)
+    Private _CurrentVolDedPayment As Databases.GLDSYS.VOL_DED_PAYMENT
     Private _XferRecord As New Databases.GLDSYS.VOL_DED_PAYMENT(Nothing)
     Private _CompletedLoad As Boolean = False
     Private _SaveClose As Boolean = False

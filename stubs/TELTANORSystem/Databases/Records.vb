@@ -55,36 +55,28 @@ Namespace TELTANORSystem.Databases
             End Sub
         End Class
 
-        Public Class VOL_DED_PAYMENT
-            Public Property No As String = ""
-            Public Property DiGl As String = ""
-            Public Property DiNoRef As String = ""
-            Public Property VdNo As String = ""
-            Public Property PdMm As String = ""
-            Public Property PdYy As String = ""
-            Public Property PdCycle As String = ""
-            Public Property Acctclass As String = ""
-            Public Property Amount As Double
-            Public Property DatePaid As Date = New Date(1899, 12, 31)
-            Public Property WrNo As String = ""
+        ''' <summary>A payment record: a Structure, so a record declared without New is an empty one.</summary>
+        Public Structure VOL_DED_PAYMENT
+            Public No, DiGl, DiNoRef, VdNo, PdMm, PdYy, PdCycle, Acctclass, WrNo As String
+            Public Amount As Double
+            Public DatePaid As Date
 
             Public Sub New(ByVal init As Object)
+                No = "" : DiGl = "" : DiNoRef = "" : VdNo = "" : PdMm = "" : PdYy = "" : PdCycle = "" : Acctclass = "" : WrNo = ""
+                DatePaid = New Date(1899, 12, 31)
             End Sub
-        End Class
+        End Structure
 
-        Public Class VP_DETAIL
-            Public Property VpdDiGl As String = ""
-            Public Property VpdDiNoRef As String = ""
-            Public Property VpdNo As String = ""
-            Public Property VpdWrNo As String = ""
-            Public Property VpdDate As Date = New Date(1899, 12, 31)
-            Public Property VpdSsn As String = ""
-            Public Property VpdDesc As String = ""
-            Public Property VpdAmount As Double
+        Public Structure VP_DETAIL
+            Public VpdDiGl, VpdDiNoRef, VpdNo, VpdWrNo, VpdSsn, VpdDesc As String
+            Public VpdDate As Date
+            Public VpdAmount As Double
 
             Public Sub New(ByVal init As Object)
+                VpdDiGl = "" : VpdDiNoRef = "" : VpdNo = "" : VpdWrNo = "" : VpdSsn = "" : VpdDesc = ""
+                VpdDate = New Date(1899, 12, 31)
             End Sub
-        End Class
+        End Structure
 
     End Namespace
 
