@@ -1326,9 +1326,8 @@ Public Class frmMain
             End Try
 
             ' A row whose DatePaid is "00000000" or blank counts as unpaid. A paid row can never
-            ' be changed or deleted, whatever the user's rights. If there is no current row, v
-            ' falls back to "00000000".
-            If v = "00000000" Or v = "" Then
+            ' be changed or deleted, whatever the user's rights, and neither can a missing one.
+            If _ValidSelection And (v = "00000000" Or v = "") Then
                 tsmChange.Enabled = cChange
                 tsbChange.Enabled = cChange
                 tsmDelete.Enabled = cDelete

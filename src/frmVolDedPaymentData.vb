@@ -875,9 +875,10 @@ Partial Friend Class frmVolDedPaymentData
                 End If
             Next
             ' A non-MPE payment needs at least one detail line. The hold set at the top is
-            ' released because no callback will come.
+            ' released because no callback will come, and a later plain Save does not close.
             If detailcol.Count = 0 Then
                 MsgBox("At least one Vol Ded Payment Detail record is required.", MsgBoxStyle.Exclamation, TELTANORGlobal.ApplicationFriendlyName)
+                _SaveClose = False
                 FormHolding(False)
                 Exit Sub
             End If

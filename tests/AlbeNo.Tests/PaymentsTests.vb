@@ -302,8 +302,13 @@ Public Class PaymentsTests
     End Sub
 
     <Fact>
-    Public Sub APaidPaymentCannotBeChangedOrDeleted()
+    Public Sub APaidOrMissingPaymentCannotBeChangedOrDeleted()
         Run(Sub()
+                Panel.qtxtPayFrom.Text = "999999"
+                Search()
+                Assert.Equal({False, False}, {Main.tsmChange.Enabled, Main.tsmDelete.Enabled})
+                Panel.ClearFields()
+                Panel.qchkUnpaid.Checked = False
                 Search()
                 SelectRow("000101")
                 Assert.Equal({False, False, True}, {Main.tsmChange.Enabled, Main.tsmDelete.Enabled, Main.tsmInspect.Enabled})
@@ -317,6 +322,20 @@ Public Class PaymentsTests
                 Assert.Equal(1, deleted)
                 Assert.Equal({"Vol Ded Payment 000101 was paid on 01/31/2024 (warrant 00012345) and cannot be deleted."}, Dialogs.Shown)
                 Assert.NotNull(Payment("000101"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndCloseWithoutDetailLinesIsRefusedAndALaterSaveKeepsTheFormOpen()
+        Run(Sub()
+                Dim f As AlbeNo.frmVolDedPaymentData = Open(Main.tsmAddNew)
+                Fill(f, "0105", "1020003200")
+                Click(f.tsbSaveClose)
+                Assert.Equal({"At least one Vol Ded Payment Detail record is required."}, Dialogs.Shown)
+                AddLine(f, "04/15/2024", "", "APRIL", "10.00")
+                Click(f.tsbSave)
+                Assert.False(f.IsDisposed)
+                Assert.NotNull(Payment("000106"))
             End Sub)
     End Sub
 
