@@ -1329,11 +1329,11 @@ ShowResult:
         If _IsMPE Then
             ' MPE uses a shorter default height because the detail grid is hidden.
             Me.Height = CInt(QSSXDSProxy.SettingValue("GENERAL", "frmVolDedPayment-HEIGHT".ToUpper, CStr(375)))
-            If Me.Height < 4000 Then Me.Height = 375
+            If Me.Height < 375 Then Me.Height = 375
             qgrdDetail.Visible = False
         Else
             Me.Height = CInt(QSSXDSProxy.SettingValue("GENERAL", "frmVolDedPayment-HEIGHT".ToUpper, CStr(600)))
-            If Me.Height < 4000 Then Me.Height = 600
+            If Me.Height < 600 Then Me.Height = 600
             qgrdDetail.Visible = True
         End If
         Me.Width = CInt(QSSXDSProxy.SettingValue("GENERAL", "frmVolDedPayment-WIDTH".ToUpper, CStr(689)))

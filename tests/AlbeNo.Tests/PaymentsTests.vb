@@ -236,17 +236,17 @@ Public Class PaymentsTests
     End Sub
 
     <Fact>
-    Public Sub ClosingWithUnsavedChangesOffersToSaveAndTheFormKeepsItsWidth()
+    Public Sub ClosingWithUnsavedChangesOffersToSaveAndTheFormKeepsItsSize()
         Run(Sub()
                 Dim f As AlbeNo.frmVolDedPaymentData = Open(Main.tsmChange, "000104")
                 f.qcboVolDed.SelectedItem = "0105"
-                f.Width = 760
+                f.Size = New Size(760, 640)
                 Click(f.tsbClose, DialogResult.Yes)
                 Assert.Equal({"You have unsaved changes in this form. Do you want to save them before closing?"}, Dialogs.Shown)
                 Assert.True(f.IsDisposed)
                 Assert.Equal("0105", Payment("000104")("VdNo"))
                 Assert.Equal("760", QSSXDSProxy.SettingValue("GENERAL", "FRMVOLDEDPAYMENT-WIDTH"))
-                Assert.Equal(760, Open(Main.tsmInspect, "000104").Width)
+                Assert.Equal(New Size(760, 640), Open(Main.tsmInspect, "000104").Size)
             End Sub)
     End Sub
 
