@@ -14,7 +14,6 @@ Namespace TELTANORSystem.TELTANORNetBase
         Private Shared _SettingsUser As String = ""
         Private Shared _Settings As New List(Of Dictionary(Of String, String))
         Private Shared ReadOnly _PendingUpdates As New List(Of Dictionary(Of String, String))
-        Private Shared ReadOnly _RequestedMF As New List(Of String)
         Private Shared ReadOnly _MasterFiles As New Dictionary(Of String, Dictionary(Of String, IMasterfileRetriever))
 
 #Region "Settings"
@@ -67,13 +66,12 @@ Namespace TELTANORSystem.TELTANORNetBase
 
 #Region "Master files"
 
+        ''' <summary>Nothing to fetch ahead: each master file is read when it is set up.</summary>
         Public Shared Sub ADDMF(ByVal masterFileName As String, ByVal filter As String)
-            _RequestedMF.Add(masterFileName)
         End Sub
 
         ''' <summary>Answers DoneGettingMF on the registered XDS callback; the files are read when asked for.</summary>
         Public Shared Sub GetRequestedMF()
-            _RequestedMF.Clear()
             If TELTANORGlobal.XDSCallBack IsNot Nothing Then TELTANORGlobal.XDSCallBack.OnDoneGettingMF(Nothing)
         End Sub
 

@@ -47,10 +47,8 @@ Namespace TELTANORSystem.TELTANORNetBase
 
         Public Property TaskInfo As ServerTaskInfo
         Public ReadOnly Property ServerDataType As String
-        Public ReadOnly Property Name As String
 
         Friend Sub New(ByVal name As String, ByVal taskInfo As ServerTaskInfo, ByVal callBack As ISocketCallBack, ByVal statusCallBack As IServerStatusCallBack)
-            Me.Name = name
             Me.TaskInfo = taskInfo
             _CallBack = callBack
             _StatusCallBack = statusCallBack
