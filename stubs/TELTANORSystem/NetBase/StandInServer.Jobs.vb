@@ -200,17 +200,12 @@ Namespace TELTANORSystem.TELTANORNetBase
             Return Integer.TryParse(mm, m) AndAlso m >= 1 AndAlso m <= 12
         End Function
 
-        Private Shared Function SameDistrict(ByVal a As String, ByVal b As String) As Boolean
-            Dim x, y As Integer
-            Return Integer.TryParse(a, x) AndAlso Integer.TryParse(b, y) AndAlso x = y
-        End Function
-
         Private Shared Function DistrictOnFile(ByVal district As String) As Boolean
-            Return StandInData.ReadTable("perpay.district").Any(Function(r) SameDistrict(r("No"), district))
+            Return StandInData.ReadTable("perpay.district").Any(Function(r) SameNumber(r("No"), district))
         End Function
 
         Private Shared Function HistoryFileOnFile(ByVal name As String, ByVal district As String) As Boolean
-            Return name <> "" AndAlso StandInData.ReadTable("histfiles").Any(Function(r) String.Equals(r("Name").Trim, name, StringComparison.OrdinalIgnoreCase) AndAlso SameDistrict(r("District"), district))
+            Return name <> "" AndAlso StandInData.ReadTable("histfiles").Any(Function(r) String.Equals(r("Name").Trim, name, StringComparison.OrdinalIgnoreCase) AndAlso SameNumber(r("District"), district))
         End Function
 
         ''' <summary>The next job number from the counter in the data folder.</summary>
