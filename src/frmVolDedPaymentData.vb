@@ -1347,6 +1347,7 @@ ShowResult:
         loc.Y = CInt(QSSXDSProxy.SettingValue("GENERAL", "frmVolDedPayment-LEFT".ToUpper, CStr(0)))
         If Me.Width - loc.Y < 0 Then loc.Y = 0
 
+        Me.StartPosition = FormStartPosition.Manual
         Me.Location = loc
     End Sub
 

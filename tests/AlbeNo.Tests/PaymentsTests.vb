@@ -241,12 +241,13 @@ Public Class PaymentsTests
                 Dim f As AlbeNo.frmVolDedPaymentData = Open(Main.tsmChange, "000104")
                 f.qcboVolDed.SelectedItem = "0105"
                 f.Size = New Size(760, 640)
+                f.Location = New Point(150, 120)
                 Click(f.tsbClose, DialogResult.Yes)
                 Assert.Equal({"You have unsaved changes in this form. Do you want to save them before closing?"}, Dialogs.Shown)
                 Assert.True(f.IsDisposed)
                 Assert.Equal("0105", Payment("000104")("VdNo"))
                 Assert.Equal("760", QSSXDSProxy.SettingValue("GENERAL", "FRMVOLDEDPAYMENT-WIDTH"))
-                Assert.Equal(New Size(760, 640), Open(Main.tsmInspect, "000104").Size)
+                Assert.Equal(New Rectangle(150, 120, 760, 640), Open(Main.tsmInspect, "000104").Bounds)
             End Sub)
     End Sub
 
