@@ -70,6 +70,7 @@ Public Class DropDownData
     Protected Friend Sub UpdateDistrictHash()
 
         '** Populate the district Hash Table **
+        _DistrictHash.Clear()
         For Each de As KeyValuePair(Of String, TELTANORSystem.TELTANORNetBase.IMasterfileRetriever) In _DistrictsDictionary
             Dim row As TELTANORSystem.Databases.PERPAY.DISTRICT = CType(de.Value, TELTANORSystem.Databases.PERPAY.DISTRICT)
 
