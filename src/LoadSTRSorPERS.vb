@@ -219,8 +219,8 @@ Public Class LoadSTRSorPERS
                         sbInfo.Append(Right("000000" & _ArrearsDateTo, 6))
                         sbInfo.Append("  ")
                         ' A Nothing in District, Year, Site, StreamFile or MTCStatus throws
-                        ' here or above. The Catch swallows it, and the getter returns only
-                        ' what was appended so far.
+                        ' here or above. The Catch passes it on to the caller, so no partial
+                        ' header is returned.
                         sbInfo.Append(_MTCStatus.PadRight(1))
                         sbInfo.Append("N")
                         x = 0
@@ -242,7 +242,7 @@ Public Class LoadSTRSorPERS
                             End If
                         Next
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 Else
                     Try
@@ -276,7 +276,7 @@ Public Class LoadSTRSorPERS
                             End If
                         Next
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 End If
                 Return sbInfo.ToString
@@ -446,9 +446,9 @@ Public Class LoadSTRSorPERS
                     ' Slots that would run past the end of the reply are skipped, and their
                     ' names in FileList stay as they were.
                     If StartIndex + 10 < .Records(0).Length Then
-                        ' The name written back keeps the trailing spaces of its 10-character
-                        ' slot.
-                        _CheckPayrollFileParms.FileName(FileNum) = .Records(0).ToString.Substring(StartIndex, 10)
+                        ' The name written back has the trailing spaces of its 10-character
+                        ' slot removed, so a blank slot stays empty.
+                        _CheckPayrollFileParms.FileName(FileNum) = RTrim(.Records(0).ToString.Substring(StartIndex, 10))
                         If RTrim(.Records(0).ToString.Substring(StartIndex, 10)).Length > 0 Then
                             If .Records(0).ToString.Substring(StartIndex + 10, 1) = "Y" Then
                                 bIsFileOK = True
@@ -524,7 +524,7 @@ Public Class LoadSTRSorPERS
             intPos = 1
             ' A record whose length is an exact multiple of L splits evenly: 396 characters
             ' with L = 132 give three lines.
-            For J As Integer = 0 To CInt((A(I).Length / L)) - 1
+            For J As Integer = 0 To CInt(Math.Ceiling(A(I).Length / L)) - 1
                 intCtr = intCtr + 1
                 ReDim Preserve AReturn(intCtr - 1)
                 Dim TS As String = Mid(A(I), intPos, L)
