@@ -403,8 +403,8 @@ Public NotInheritable Class SystemSecurityManager
       If Not TELTANORGlobal.GlobalWriteAccess Then
         __GlobalSecurityFlag = "R"
       End If
-      If __GlobalSecurityFlag <> "R" Then
-        __GlobalSecurityFlag = "W"
+      If __GlobalSecurityFlag <> "W" Then
+        __GlobalSecurityFlag = "R"
       End If
       __GlobalSecFlagResolved = True
     End If
