@@ -88,7 +88,6 @@ Public Class frmMain
         Else
             SaveSettings()
         End If
-        End
     End Sub
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         LoadMe()
@@ -679,12 +678,18 @@ Public Class frmMain
             _myAppSettingsMgr.LastSettings.Save()
             SaveAppSettingsManager()
 
-            settingsString = _SaveBytesG.Length.ToString
-            QSSXDSProxy.AddSettingsUpdate("GENERAL", "ALLSETTINGSLENGTH_G", settingsString, "No of bytes in the serialized file", False)
-            settingsString = _SaveBytesD.Length.ToString
-            QSSXDSProxy.AddSettingsUpdate("GENERAL", "ALLSETTINGSLENGTH_D", settingsString, "No of bytes in the serialized file", False)
-            settingsString = _SaveBytesU.Length.ToString
-            QSSXDSProxy.AddSettingsUpdate("GENERAL", "ALLSETTINGSLENGTH_U", settingsString, "No of bytes in the serialized file", False)
+            If _SaveBytesG IsNot Nothing Then
+                settingsString = _SaveBytesG.Length.ToString
+                QSSXDSProxy.AddSettingsUpdate("GENERAL", "ALLSETTINGSLENGTH_G", settingsString, "No of bytes in the serialized file", False)
+            End If
+            If _SaveBytesD IsNot Nothing Then
+                settingsString = _SaveBytesD.Length.ToString
+                QSSXDSProxy.AddSettingsUpdate("GENERAL", "ALLSETTINGSLENGTH_D", settingsString, "No of bytes in the serialized file", False)
+            End If
+            If _SaveBytesU IsNot Nothing Then
+                settingsString = _SaveBytesU.Length.ToString
+                QSSXDSProxy.AddSettingsUpdate("GENERAL", "ALLSETTINGSLENGTH_U", settingsString, "No of bytes in the serialized file", False)
+            End If
 
         End If
 
