@@ -155,6 +155,7 @@ Public Class frmReport
         Dim msg As String = ""
         Dim mosys As String = "04"
         Dim posys As String = "01"
+        If _IsSearching Then Exit Sub
         ' Each submit writes the job script again from index 0 and starts with an empty viewer
         ' box.
         intJobScriptEntries = 0
@@ -244,7 +245,7 @@ Public Class frmReport
         '
         Do While _IsSearching
             ' DoEvents lets the callbacks run and clear _IsSearching. It also keeps the menu and
-            ' toolbar live, so another Submit can start while this one waits.
+            ' toolbar live, but another Submit returns at once while this one waits.
             System.Windows.Forms.Application.DoEvents()
         Loop
 
@@ -313,7 +314,7 @@ Public Class frmReport
                 DisplayMsg("Deduction Processing Cycle To is requried")
                 .qtxtDedProcTo.Focus()
                 valid = False
-            ElseIf (.qtxtDedProcFrom.Text > .qtxtDedProcTo.Text) Then
+            ElseIf (Val(.qtxtDedProcFrom.Text) > Val(.qtxtDedProcTo.Text)) Then
                 DisplayMsg("Cycle From may not be greater than Cycle To")
                 .qtxtDedProcFrom.Focus()
                 valid = False
@@ -362,7 +363,7 @@ Public Class frmReport
                 DisplayMsg("Deduction Processing Cycle To is requried")
                 .qtxtDedProcTo.Focus()
                 valid = False
-            ElseIf (.qtxtDedProcFrom.Text > .qtxtDedProcTo.Text) Then
+            ElseIf (Val(.qtxtDedProcFrom.Text) > Val(.qtxtDedProcTo.Text)) Then
                 DisplayMsg("Cycle From may not be greater than Cycle To")
                 .qtxtDedProcFrom.Focus()
                 valid = False
@@ -403,7 +404,7 @@ Public Class frmReport
                 DisplayMsg("Deduction Processing Cycle To is requried")
                 .qtxtDedProcTo.Focus()
                 valid = False
-            ElseIf (.qtxtDedProcFrom.Text > .qtxtDedProcTo.Text) Then
+            ElseIf (Val(.qtxtDedProcFrom.Text) > Val(.qtxtDedProcTo.Text)) Then
                 DisplayMsg("Cycle From may not be greater than Cycle To")
                 .qtxtDedProcFrom.Focus()
                 valid = False
@@ -440,7 +441,7 @@ Public Class frmReport
                 DisplayMsg("Processing Cycle To is requried")
                 .qtxtTo1.Focus()
                 valid = False
-            ElseIf (.qtxtFrom1.Text > .qtxtTo1.Text) Then
+            ElseIf (Val(.qtxtFrom1.Text) > Val(.qtxtTo1.Text)) Then
                 DisplayMsg("Processing Cycle From may not be greater than Processing Cycle To")
                 .qtxtFrom1.Focus()
                 valid = False
@@ -471,7 +472,7 @@ Public Class frmReport
                 DisplayMsg("Processing Cycle To is requried")
                 .qtxtTo1.Focus()
                 valid = False
-            ElseIf (.qtxtFrom1.Text > .qtxtTo1.Text) Then
+            ElseIf (Val(.qtxtFrom1.Text) > Val(.qtxtTo1.Text)) Then
                 DisplayMsg("Processing Cycle From may not be greater than Processing Cycle To")
                 .qtxtFrom1.Focus()
                 valid = False
@@ -512,15 +513,16 @@ Public Class frmReport
             Case "03"
                 ' Extra security in case we get more than 1 callback for finished
                 RemoveHandler EntryPoint._SCB.NotifyProcessCommand, AddressOf ProcessReport
+                RemoveHandler EntryPoint._SCB.NotifyServerTimeout, AddressOf HandleTimeout
                 ' Shown before the status strip is updated, so the modal box holds the callback
                 ' until it is dismissed.
                 MessageBox.Show("Job Submission Successful " & strInfo, "Launch Job")
                 If EntryPoint._MySocketProxy.ServerDataType = "QDBI" Then
                     DisplayMsg("Last Job " & strInfo)
                 Else
-                    ' Substring(0, 8) throws if strInfo is shorter than 8 characters. Only a QDBI
-                    ' server skips it and shows the whole text.
-                    DisplayMsg("Last Job " & strInfo.Substring(0, 8))
+                    ' Shows at most the first 8 characters, or the whole text if shorter. Only a
+                    ' QDBI server always shows the whole text.
+                    DisplayMsg("Last Job " & strInfo.Substring(0, Math.Min(8, strInfo.Length)))
                 End If
                 ' Cleared only after the message box closes, so Submit's wait loops keep running
                 ' until then.
@@ -529,6 +531,7 @@ Public Class frmReport
 
             Case "04"
                 RemoveHandler EntryPoint._SCB.NotifyProcessCommand, AddressOf ProcessReport
+                RemoveHandler EntryPoint._SCB.NotifyServerTimeout, AddressOf HandleTimeout
                 MessageBox.Show(strInfo, "Launch Job")
                 _IsProcessing = False
                 _IsSearching = False
@@ -598,9 +601,9 @@ Public Class frmReport
     ''' </summary>
     Private Function getJobScriptLine(ByVal s1 As String) As String
         Dim s2 As String = ""
-        ' Compared before trimming, so only a slice that is exactly "PACT" matches. It gets " !"
+        ' Compared after trimming, so a padded slice holding "PACT" matches. It gets " !"
         ' and no line break, so the next line joins it on the same row.
-        If s1 = "PACT" Then
+        If s1.Trim = "PACT" Then
             s2 = s2 & " !" & s1.Trim
         Else
             s2 = s2 & " " & s1.Trim & Environment.NewLine
@@ -1315,10 +1318,10 @@ Public Class frmReport
         ' Reads entries 0 to UBound - 1, which are exactly the lines ProcessReport has filled.
         Dim uboundToken As Integer = UBound(holdJobScript)
         Dim i As Integer
+        JobScriptForm.RichTextBox1.Clear()
         For i = 1 To uboundToken
             With JobScriptForm.RichTextBox1
-                ' Appends to whatever the box already holds. Submit is the only place it is
-                ' cleared, so opening the view twice without a new submit shows the script twice.
+                ' The box is emptied just before this loop, so each view shows the script once.
                 .Text = .Text & holdJobScript(i - 1)
             End With
         Next i

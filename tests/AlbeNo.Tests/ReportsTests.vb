@@ -101,6 +101,9 @@ Public Class ReportsTests
                                Assert.Equal({"Job Submission Successful J0001001 VLD011"}, Dialogs.Shown)
                                Assert.Equal("Last Job J0001001 VLD011", Status(f))
                                Assert.Equal("1001", LastJob)
+                               Fill(f, "qtxtDedProcFrom=9;qtxtDedProcTo=10")
+                               f.tlStrpBttnSubmit.PerformClick()
+                               Assert.Equal("Last Job J0001002 VLD011", Status(f))
                            End Sub)
     End Sub
 
@@ -121,6 +124,7 @@ Public Class ReportsTests
                                              "!RUN vld015st.!pjsch.!pact",
                                              "!EOJ",
                                              "J0001001 VLD015"}, ViewScript(f))
+                               Assert.Equal(12, ViewScript(f).Length)
                                Assert.True(EntryPoint.JobScriptForm.Visible)
                            End Sub)
     End Sub
