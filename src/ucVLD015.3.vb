@@ -306,9 +306,11 @@ Public Class WaitFormManager
     Private Shared _waitForm As frmWait = New frmWait
     Private Shared WithEvents BW As New System.ComponentModel.BackgroundWorker
     Private Shared T As Threading.Thread
+    Private Shared _closeRequested As Boolean
 
     Friend Shared Sub ShowWaitForm(ByVal theMessage As String)
         frmWait.WaitMessage = theMessage
+        _closeRequested = False
         ' RunWorkerAsync throws if the worker is still busy, so this must not run again before
         ' RunWorkerCompleted has fired.
         BW.RunWorkerAsync()
@@ -316,7 +318,8 @@ Public Class WaitFormManager
 
     Friend Shared Sub CloseWaitForm()
         ' Hides rather than closes, so the same _waitForm instance can be shown again later. If
-        ' this runs before RunWorkerCompleted fires, the later Show still makes the form appear.
+        ' this runs before RunWorkerCompleted fires, the later Show is skipped.
+        _closeRequested = True
         _waitForm.Hide()
     End Sub
 
@@ -329,6 +332,6 @@ Public Class WaitFormManager
     ''' synchronization context, so the form is shown from the UI thread.
     ''' </summary>
     Private Shared Sub BW_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BW.RunWorkerCompleted
-        ShowtheForm()
+        If Not _closeRequested Then ShowtheForm()
     End Sub
 End Class
