@@ -21,7 +21,7 @@ Partial Public Class ucVLD010
     ''' Runs when the control loads: seed the fixed cycle, size the history file box for the server,
     ''' then fill the drop-downs.
     ''' </summary>
-    Private Sub ucBM0850_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ucVLD010_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearFields never touches this box, so "00" stays after a clear.
         qtxtCycleP.Text = "00"
         ' Only a "QDBI" server narrows the history file entry to 8 characters and 67 pixels; other

@@ -33,7 +33,7 @@ Partial Public Class ucVLD011
     ''' class. The dropdowns are filled last. ClearFields sets their SelectedIndex to 0, so it
     ''' expects this to have run first.
     ''' </summary>
-    Private Sub ucBM0850_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ucVLD011_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' This is the only place the value is set. ClearFields never touches qtxtCycleP, so after
         ' a reset it keeps "00" or whatever the user typed since.
         qtxtCycleP.Text = "00"

@@ -3,10 +3,10 @@ Partial Public Class ucVLD015
     Inherits System.Windows.Forms.UserControl
 
     ''' <summary>
-    ''' The Handles clause, not the method name, ties this to the control's Load event, so the name
-    ''' need not match this control. Load runs once, so values set here are not reapplied later.
+    ''' The Handles clause ties this to the control's Load event. Load runs once, so values set here
+    ''' are not reapplied later.
     ''' </summary>
-    Private Sub ucBM0850_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ucVLD015_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Only the cycle P box gets a starting value. ClearFields never touches it, so "00", or
         ' whatever was typed since, survives a clear.
