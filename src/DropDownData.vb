@@ -79,7 +79,7 @@ Public Class DropDownData
                 Try
                     ' Hashtable.Add throws on a repeated district number; the catch skips it,
                     ' keeping the first name.
-                    _DistrictHash.Add(CType(de.Value, TELTANORSystem.Databases.PERPAY.DISTRICT).No.ToString, CType(de.Value, TELTANORSystem.Databases.PERPAY.DISTRICT).Name.ToString)
+                    _DistrictHash.Add(row.No.ToString, row.Name.ToString)
                 Catch ex As Exception
 
                 End Try

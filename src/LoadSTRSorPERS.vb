@@ -527,7 +527,6 @@ Public Class LoadSTRSorPERS
             For J As Integer = 0 To CInt(Math.Ceiling(A(I).Length / L)) - 1
                 intCtr = intCtr + 1
                 ReDim Preserve AReturn(intCtr - 1)
-                Dim TS As String = Mid(A(I), intPos, L)
                 AReturn(intCtr - 1) = Mid(A(I), intPos, L)
                 intPos += L
             Next

@@ -1138,7 +1138,6 @@ Public Class frmMain
     Private Sub retagNodes()
         Dim Nodes As ArrayList = GetAllNodes(treeMain)
         Dim index As Integer
-        Dim tmpABS As String
         Dim tmpTOPSUB As String
         Dim tmpTAG As String
         Dim n As TreeNode
@@ -1168,7 +1167,6 @@ Public Class frmMain
         Dim Nodes As ArrayList = GetAllNodes(treeMain)
         Dim sb As New StringBuilder
         Dim index As Integer
-        Dim tmpABS As String
         Dim tmpTOPSUB As String
         Dim tmpTAG As String
 
@@ -1526,20 +1524,20 @@ Public Class frmMain
 
             With TMPSearchParms
                 .District = TELTANORClass.UserDiNo
-                If Not Trim(CStr(UcVDPaySearch1.qtxtPayFrom.Text)) = "" Then .VPNumFrom = Trim(CStr(UcVDPaySearch1.qtxtPayFrom.Text))
-                If Not Trim(CStr(UcVDPaySearch1.qtxtPayTo.Text)) = "" Then .VPNumTo = Trim(CStr(UcVDPaySearch1.qtxtPayTo.Text))
+                If Not Trim(UcVDPaySearch1.qtxtPayFrom.Text) = "" Then .VPNumFrom = Trim(UcVDPaySearch1.qtxtPayFrom.Text)
+                If Not Trim(UcVDPaySearch1.qtxtPayTo.Text) = "" Then .VPNumTo = Trim(UcVDPaySearch1.qtxtPayTo.Text)
                 If Not UcVDPaySearch1.qdatPaidFrom.Value = CDate("12/31/1899") And Not Trim(CStr(UcVDPaySearch1.qdatPaidFrom.ValueOnScreen)) = "/  /" Then .DatePaidFrom = getCCYYMMDDStringFromDate(UcVDPaySearch1.qdatPaidFrom.Value)
                 If Not UcVDPaySearch1.qdatPaidTo.Value = CDate("12/31/1899") And Not Trim(CStr(UcVDPaySearch1.qdatPaidTo.ValueOnScreen)) = "/  /" Then .DatePaidTo = getCCYYMMDDStringFromDate(UcVDPaySearch1.qdatPaidTo.Value)
 
-                If Not Trim(CStr(UcVDPaySearch1.qtxtWarrFrom.Text)) = "" Then .WarrNumFrom = Trim(CStr(UcVDPaySearch1.qtxtWarrFrom.Text))
-                If Not Trim(CStr(UcVDPaySearch1.qtxtWarrTo.Text)) = "" Then .WarrNumTo = Trim(CStr(UcVDPaySearch1.qtxtWarrTo.Text))
+                If Not Trim(UcVDPaySearch1.qtxtWarrFrom.Text) = "" Then .WarrNumFrom = Trim(UcVDPaySearch1.qtxtWarrFrom.Text)
+                If Not Trim(UcVDPaySearch1.qtxtWarrTo.Text) = "" Then .WarrNumTo = Trim(UcVDPaySearch1.qtxtWarrTo.Text)
 
-                If Not Trim(CStr(UcVDPaySearch1.qtxtVolDedFrom.Text)) = "" Then .VDNumFrom = Trim(CStr(UcVDPaySearch1.qtxtVolDedFrom.Text))
-                If Not Trim(CStr(UcVDPaySearch1.qtxtVolDedTo.Text)) = "" Then .VDNumTo = Trim(CStr(UcVDPaySearch1.qtxtVolDedTo.Text))
+                If Not Trim(UcVDPaySearch1.qtxtVolDedFrom.Text) = "" Then .VDNumFrom = Trim(UcVDPaySearch1.qtxtVolDedFrom.Text)
+                If Not Trim(UcVDPaySearch1.qtxtVolDedTo.Text) = "" Then .VDNumTo = Trim(UcVDPaySearch1.qtxtVolDedTo.Text)
 
                 If Not UcVDPaySearch1.qdatAuditFrom.Value = CDate("12/31/1899") And Not Trim(CStr(UcVDPaySearch1.qdatAuditFrom.ValueOnScreen)) = "/  /" Then .AuditDateFrom = getCCYYMMDDStringFromDate(UcVDPaySearch1.qdatAuditFrom.Value)
                 If Not UcVDPaySearch1.qdatAuditTo.Value = CDate("12/31/1899") And Not Trim(CStr(UcVDPaySearch1.qdatAuditTo.ValueOnScreen)) = "/  /" Then .AuditDateTo = getCCYYMMDDStringFromDate(UcVDPaySearch1.qdatAuditTo.Value)
-                If Not Trim(CStr(UcVDPaySearch1.qtxtAuditID.Text)) = "" Then .AuditID = Trim(CStr(UcVDPaySearch1.qtxtAuditID.Text))
+                If Not Trim(UcVDPaySearch1.qtxtAuditID.Text) = "" Then .AuditID = Trim(UcVDPaySearch1.qtxtAuditID.Text)
 
                 If UcVDPaySearch1.qchkUnpaid.Checked = True Then .UnpaidVP = "Y" Else .UnpaidVP = " "
             End With
@@ -1564,15 +1562,15 @@ Public Class frmMain
 
         If UcVDPaySearch1.HasEntry = False Then Return True
 
-        If Trim(CStr(UcVDPaySearch1.qtxtPayFrom.Text)) <> "" Then
-            If Trim(CStr(UcVDPaySearch1.qtxtPayTo.Text)) = "" Then UcVDPaySearch1.qtxtPayTo.Text = UcVDPaySearch1.qtxtPayFrom.Text
+        If Trim(UcVDPaySearch1.qtxtPayFrom.Text) <> "" Then
+            If Trim(UcVDPaySearch1.qtxtPayTo.Text) = "" Then UcVDPaySearch1.qtxtPayTo.Text = UcVDPaySearch1.qtxtPayFrom.Text
 
             If CLng(UcVDPaySearch1.qtxtPayFrom.Text) > CLng(UcVDPaySearch1.qtxtPayTo.Text) Then
                 MsgBox("The Vol-Ded Payment # Range From value cannot be greater than the To value.", MsgBoxStyle.Exclamation, ApplicationFriendlyName)
                 Err1 = True
                 GoTo ValFields_Exit
             End If
-        ElseIf Trim(CStr(UcVDPaySearch1.qtxtPayTo.Text)) <> "" Then
+        ElseIf Trim(UcVDPaySearch1.qtxtPayTo.Text) <> "" Then
             MsgBox("A To value was specified for the Vol-Ded Payment # Range without specifiying a From value.", MsgBoxStyle.Exclamation, ApplicationFriendlyName)
             Err1 = True
             GoTo ValFields_Exit
@@ -1596,29 +1594,29 @@ Public Class frmMain
             GoTo ValFields_Exit
         End If
 
-        If Trim(CStr(UcVDPaySearch1.qtxtWarrFrom.Text)) <> "" Then
-            If Trim(CStr(UcVDPaySearch1.qtxtWarrTo.Text)) = "" Then UcVDPaySearch1.qtxtWarrTo.Text = UcVDPaySearch1.qtxtWarrFrom.Text
+        If Trim(UcVDPaySearch1.qtxtWarrFrom.Text) <> "" Then
+            If Trim(UcVDPaySearch1.qtxtWarrTo.Text) = "" Then UcVDPaySearch1.qtxtWarrTo.Text = UcVDPaySearch1.qtxtWarrFrom.Text
 
             If CLng(UcVDPaySearch1.qtxtWarrFrom.Text) > CLng(UcVDPaySearch1.qtxtWarrTo.Text) Then
                 MsgBox("The Warrant # Range From value cannot be greater than the To value.", MsgBoxStyle.Exclamation, ApplicationFriendlyName)
                 Err1 = True
                 GoTo ValFields_Exit
             End If
-        ElseIf Trim(CStr(UcVDPaySearch1.qtxtWarrTo.Text)) <> "" Then
+        ElseIf Trim(UcVDPaySearch1.qtxtWarrTo.Text) <> "" Then
             MsgBox("A To value was specified for the Warrant # Range without specifiying a From value.", MsgBoxStyle.Exclamation, ApplicationFriendlyName)
             Err1 = True
             GoTo ValFields_Exit
         End If
 
-        If Trim(CStr(UcVDPaySearch1.qtxtVolDedFrom.Text)) <> "" Then
-            If Trim(CStr(UcVDPaySearch1.qtxtVolDedTo.Text)) = "" Then UcVDPaySearch1.qtxtVolDedTo.Text = UcVDPaySearch1.qtxtVolDedFrom.Text
+        If Trim(UcVDPaySearch1.qtxtVolDedFrom.Text) <> "" Then
+            If Trim(UcVDPaySearch1.qtxtVolDedTo.Text) = "" Then UcVDPaySearch1.qtxtVolDedTo.Text = UcVDPaySearch1.qtxtVolDedFrom.Text
 
             If CLng(UcVDPaySearch1.qtxtVolDedFrom.Text) > CLng(UcVDPaySearch1.qtxtVolDedTo.Text) Then
                 MsgBox("The Vol-Ded # Range From value cannot be greater than the To value.", MsgBoxStyle.Exclamation, ApplicationFriendlyName)
                 Err1 = True
                 GoTo ValFields_Exit
             End If
-        ElseIf Trim(CStr(UcVDPaySearch1.qtxtVolDedTo.Text)) <> "" Then
+        ElseIf Trim(UcVDPaySearch1.qtxtVolDedTo.Text) <> "" Then
             MsgBox("A To value was specified for the Vol-Ded # Range without specifiying a From value.", MsgBoxStyle.Exclamation, ApplicationFriendlyName)
             Err1 = True
             GoTo ValFields_Exit

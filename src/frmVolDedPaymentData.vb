@@ -505,21 +505,21 @@ Partial Friend Class frmVolDedPaymentData
     End Sub
     Private Sub ResolveOwnerDist()
         Try
-            qtxtOwnerDistName.Text = _DropDownData.Districts(qtxtOwnerDist.Text.ToString).ToString
+            qtxtOwnerDistName.Text = _DropDownData.Districts(qtxtOwnerDist.Text).ToString
         Catch ex As Exception
             qtxtOwnerDistName.Text = ""
         End Try
     End Sub
     Private Sub ResolveRefDist()
         Try
-            qtxtRefDistName.Text = _DropDownData.Districts(qtxtRefDist.Text.ToString).ToString
+            qtxtRefDistName.Text = _DropDownData.Districts(qtxtRefDist.Text).ToString
         Catch ex As Exception
             qtxtRefDistName.Text = ""
         End Try
     End Sub
     Private Sub ResolveVolDed()
         Try
-            qtxtVolDedName.Text = _DropDownData.VolDedInfo(qcboVolDed.Text.ToString).ToString
+            qtxtVolDedName.Text = _DropDownData.VolDedInfo(qcboVolDed.Text).ToString
         Catch ex As Exception
             qtxtVolDedName.Text = ""
         End Try
@@ -536,7 +536,7 @@ Partial Friend Class frmVolDedPaymentData
         If _MyMode <> ConstantsAndStructures.TELTANOREnumerations.DATA_FORM_MODE.Add Then Exit Sub
 
         Try
-            qtxtOwnerDistName.Text = _DropDownData.Districts(qtxtOwnerDist.Text.ToString).ToString
+            qtxtOwnerDistName.Text = _DropDownData.Districts(qtxtOwnerDist.Text).ToString
         Catch ex As Exception
             qtxtOwnerDistName.Text = ""
         End Try
@@ -551,7 +551,7 @@ Partial Friend Class frmVolDedPaymentData
         If _MyMode <> ConstantsAndStructures.TELTANOREnumerations.DATA_FORM_MODE.Add Then Exit Sub
 
         Try
-            qtxtRefDistName.Text = _DropDownData.Districts(qtxtRefDist.Text.ToString).ToString
+            qtxtRefDistName.Text = _DropDownData.Districts(qtxtRefDist.Text).ToString
         Catch ex As Exception
             qtxtRefDistName.Text = ""
         End Try
