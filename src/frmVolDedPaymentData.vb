@@ -10,8 +10,7 @@ Imports System.ComponentModel
 
 Partial Friend Class frmVolDedPaymentData
     ''' <summary>
-    ''' These indexes must match the order in which SetGridForAdd adds columns. SaveData also reads
-    ''' cells 0, 2, 3 and 4 by literal index.
+    ''' These indexes must match the order in which SetGridForAdd adds columns.
     ''' </summary>
     Const DATE_COL As Integer = 0
     Const SSN_COL As Integer = 1
@@ -645,10 +644,10 @@ Partial Friend Class frmVolDedPaymentData
                         If row.IsNewRow Then
                             'don't do anything
                         Else
-                            ' Column 3 is AMOUNT_COL. The placeholder new-row is skipped, and
+                            ' The placeholder new-row is skipped, and
                             ' empty or unparsable amounts are skipped by the catch. For example,
                             ' rows of 10.00 and -2.50 give a total of 7.50.
-                            amount += CDbl(row.Cells(3).Value.ToString)
+                            amount += CDbl(row.Cells(AMOUNT_COL).Value.ToString)
                         End If
 
                     Catch ex As Exception
@@ -764,22 +763,22 @@ Partial Friend Class frmVolDedPaymentData
                 End If
                 Dim testtext As String = ""
                 Try
-                    testtext &= Trim(Replace(row.Cells(0).Value.ToString, "/", ""))
+                    testtext &= Trim(Replace(row.Cells(DATE_COL).Value.ToString, "/", ""))
                 Catch ex As Exception
 
                 End Try
                 Try
-                    testtext &= Trim(Replace(row.Cells(4).Value.ToString, "-", ""))
+                    testtext &= Trim(Replace(row.Cells(SSN_COL_TEXT).Value.ToString, "-", ""))
                 Catch ex As Exception
 
                 End Try
                 Try
-                    testtext &= Trim(Replace(Replace(row.Cells(3).Value.ToString, "$", ""), ".", ""))
+                    testtext &= Trim(Replace(Replace(row.Cells(AMOUNT_COL).Value.ToString, "$", ""), ".", ""))
                 Catch ex As Exception
 
                 End Try
                 Try
-                    testtext &= Trim(row.Cells(2).Value.ToString)
+                    testtext &= Trim(row.Cells(DESC_COL).Value.ToString)
                 Catch ex As Exception
 
                 End Try
@@ -797,16 +796,16 @@ Partial Friend Class frmVolDedPaymentData
                         vpdt.VpdWrNo = "00000000"
                         Try
                             ' An empty or unparsable pay date is sent as 12/31/1899.
-                            vpdt.VpdDate = CDate(row.Cells(0).Value.ToString)
+                            vpdt.VpdDate = CDate(row.Cells(DATE_COL).Value.ToString)
                         Catch ex As Exception
                             vpdt.VpdDate = CDate("12/31/1899")
                         End Try
                         Try
                             ' The SSN is sent without dashes, so "123-45-6789" becomes
                             ' "123456789". Blank or missing values are sent as "000000000".
-                            Dim ssnstr As String = row.Cells(4).Value.ToString
+                            Dim ssnstr As String = row.Cells(SSN_COL_TEXT).Value.ToString
                             If ssnstr <> "" Then
-                                ssnstr = Replace(row.Cells(4).Value.ToString, "-", "")
+                                ssnstr = Replace(row.Cells(SSN_COL_TEXT).Value.ToString, "-", "")
                                 ssnstr = Trim(ssnstr)
                                 If ssnstr <> "" Then
                                     vpdt.VpdSsn = ssnstr
@@ -820,7 +819,7 @@ Partial Friend Class frmVolDedPaymentData
                             vpdt.VpdSsn = "000000000"
                         End Try
                         Try
-                            vpdt.VpdDesc = row.Cells(2).Value.ToString
+                            vpdt.VpdDesc = row.Cells(DESC_COL).Value.ToString
                         Catch ex As Exception
 
                         End Try
@@ -828,7 +827,7 @@ Partial Friend Class frmVolDedPaymentData
                         Try
                             ' If the amount cannot be parsed, VpdAmount keeps whatever value the
                             ' new object holds.
-                            vpdt.VpdAmount = CDbl(row.Cells(3).Value.ToString)
+                            vpdt.VpdAmount = CDbl(row.Cells(AMOUNT_COL).Value.ToString)
                         Catch ex As Exception
 
                         End Try
@@ -839,14 +838,14 @@ Partial Friend Class frmVolDedPaymentData
                         vpdt.VpdNo = _CurrentVolDedPayment.No
                         vpdt.VpdWrNo = _CurrentVolDedPayment.WrNo
                         Try
-                            vpdt.VpdDate = CDate(row.Cells(0).Value.ToString)
+                            vpdt.VpdDate = CDate(row.Cells(DATE_COL).Value.ToString)
                         Catch ex As Exception
                             vpdt.VpdDate = CDate("12/31/1899")
                         End Try
                         Try
-                            Dim ssnstr As String = row.Cells(4).Value.ToString
+                            Dim ssnstr As String = row.Cells(SSN_COL_TEXT).Value.ToString
                             If ssnstr <> "" Then
-                                ssnstr = Replace(row.Cells(4).Value.ToString, "-", "")
+                                ssnstr = Replace(row.Cells(SSN_COL_TEXT).Value.ToString, "-", "")
                                 ssnstr = Trim(ssnstr)
                                 If ssnstr <> "" Then
                                     vpdt.VpdSsn = ssnstr
@@ -860,13 +859,13 @@ Partial Friend Class frmVolDedPaymentData
                             vpdt.VpdSsn = "000000000"
                         End Try
                         Try
-                            vpdt.VpdDesc = row.Cells(2).Value.ToString
+                            vpdt.VpdDesc = row.Cells(DESC_COL).Value.ToString
                         Catch ex As Exception
 
                         End Try
 
                         Try
-                            vpdt.VpdAmount = CDbl(row.Cells(3).Value.ToString)
+                            vpdt.VpdAmount = CDbl(row.Cells(AMOUNT_COL).Value.ToString)
                         Catch ex As Exception
 
                         End Try
