@@ -1,4 +1,0 @@
-Partial Class ucVLD500
-    Inherits System.Windows.Forms.UserControl
-
-End Class
