@@ -1030,7 +1030,19 @@ ShowResult:
     End Sub
     Private Sub DoReverse()
         ' This flips the sign of a non-zero amount, so 25.00 becomes -25.00 in currency format.
-        ' Zero is left unchanged.
+        ' Zero is left unchanged. Off MPE the amount is the sum of the detail lines, so each line
+        ' is flipped and the total recomputed from them.
+        If Not _IsMPE Then
+            For Each row As DataGridViewRow In qgrdDetail.Rows
+                Try
+                    If Not row.IsNewRow Then row.Cells(AMOUNT_COL).Value = -CDec(row.Cells(AMOUNT_COL).Value.ToString)
+                Catch ex As Exception
+
+                End Try
+            Next
+            CalcPaidAmount()
+            Exit Sub
+        End If
         Dim c As Double = CDbl(qtxtAmount.Text)
         If c <> 0 Then
             c = c * -1

@@ -188,8 +188,8 @@ Public Class PaymentsTests
                 Click(f.tsbReverse)
                 Assert.Equal(Money(-310.75D), f.qtxtAmount.Text)
                 Click(f.tsbSaveClose)
-                Assert.Equal("0210", Payment("000106")("VdNo"))
-                Assert.Equal(2, Lines("000106").Count)
+                Assert.Equal({"0210", "-310.75"}, {Payment("000106")("VdNo"), Payment("000106")("Amount")})
+                Assert.Equal({"-155.25", "-155.50"}, Lines("000106").Select(Function(l) l("Amount")))
                 Assert.NotNull(Payment("000103"))
             End Sub)
     End Sub
